@@ -1,0 +1,164 @@
+Imports System.IO
+
+''' <summary>
+''' Lists the ordered items and applies a delivery to the stock file.
+''' </summary>
+Public Class PurchaseOrder2
+
+    Public table As New DataTable
+    Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+
+        Dim thisline As String
+        Dim stock As String
+        Dim split(15) As String
+        Dim store_ID(15) As String
+        Dim order_qty(15) As String
+        Dim PO_cut(11) As String
+        Dim result As String
+        Dim i As Integer = 0
+        Dim k As Integer = 0
+        Dim q As Integer
+
+
+        Dim sr As New StreamReader("PurchaseOrder.csv") '//purchase order file
+
+        Dim myReaderStock As New StreamReader("StockData.csv") '//stock table open for reading
+        Dim myWriteStock As New StreamWriter("temp.csv") '//stock table open for writing
+
+
+        '// search through po file//
+        '//within do loop load records into array//
+
+        '//if criteria met delivery quantity added to current stock quantity (stock data file is updated)
+
+        While sr.Peek <> -1 OrElse myReaderStock.Peek <> -1
+            While myReaderStock.Peek <> -1
+
+                ' Reads the whole order file on the first pass only. Orders must be in the same
+                ' order as their stock records, since k moves on only after a match.
+                Do While Not sr.EndOfStream
+                    thisline = sr.ReadLine()
+                    PO_cut = thisline.Split(","c)  '//splitting items
+                    ' Field 0 is the item ID and field 2 is the ordered quantity.
+                    store_ID(i) = PO_cut(0)
+                    order_qty(i) = PO_cut(2)
+                    i = i + 1
+                Loop
+
+                stock = myReaderStock.ReadLine()
+                split = stock.Split(","c)
+
+                If store_ID(k) = split(0) Then '//compare stock id and order ids and if equal make changes
+                    k = k + 1
+                    ' Val reads the leading number, so stock "12" plus order "5" gives 17. Text
+                    ' that is not a number counts as 0.
+                    q = Val(split(3)) + Val(order_qty(k - 1))
+
+                    split(0) = split(0)
+                    split(1) = split(1)
+                    split(2) = split(2)
+                    ' Field 3 of a stock record holds the quantity on hand.
+                    split(3) = q
+                    split(4) = split(4)
+
+                    split(5) = split(5)
+                    split(6) = split(6)
+
+                    result = Join(split, ",")
+
+                    myWriteStock.WriteLine(result)  '//write out changed record to temp file
+                Else
+                    ' Every stock line goes to temp.csv, so it stays a full copy of the stock
+                    ' table.
+                    myWriteStock.WriteLine(stock)  '//if no changes write to temp file whole stock record
+                End If
+            End While
+
+
+        End While
+
+
+        DataGridView2.Rows.Clear() '//clear table of information
+
+        ' All three files must be closed before they are deleted and replaced below.
+        sr.Close()
+        myWriteStock.Close()
+        myReaderStock.Close()
+
+        File.Delete("PurchaseOrder.csv")    '//delete original file
+        File.Delete("StockData.csv")
+
+        ' File.Copy will not overwrite, so both targets are deleted first.
+        File.Copy("temp.csv", "StockData.csv")   '//copy temp file to original file name
+        File.Copy("emptyfile.csv", "PurchaseOrder.csv")
+
+
+    End Sub
+
+    Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+
+        Dim sr As New StreamReader("SupplierAddress.csv", True) '//supplier address file
+        Dim SupplierDetails(2) As String
+
+        Dim thisline As String = Nothing
+
+
+        ' Only the last line read is kept, and the list box shows that whole line.
+        While sr.Peek <> -1
+            thisline = sr.ReadLine()
+            SupplierDetails = thisline.Split(","c)
+        End While
+
+        sr.Close()
+
+        ListBox1.Items.Clear()
+
+        ListBox1.Items.Add(thisline)
+    End Sub
+
+    Private Sub PurchaseOrder2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Dim dt As New DataTable()
+        Dim namedTable As DataTable
+        namedTable = New DataTable("table")
+
+        Dim filepath0 As String = "StockData.csv"
+        Dim reader As New StreamReader("PurchaseOrder.csv")
+        'Create new Data Table
+        dt.Columns.Add("ID", Type.GetType("System.String"))
+        dt.Columns.Add("Name", Type.GetType("System.String"))
+        dt.Columns.Add("Quantity", Type.GetType("System.String"))
+        dt.Columns.Add("Unit Price", Type.GetType("System.String"))
+        dt.Columns.Add("Description", Type.GetType("System.String"))
+
+        While reader.Peek() <> -1
+            Dim line As String = reader.ReadLine()
+            If line Is Nothing Then
+                Exit While
+            End If
+
+            Dim data As String() = line.Split(","c)
+            'adding new rows to data table
+            Dim newRow As DataRow = dt.NewRow()
+
+            newRow.Item("ID") = data(0)
+            ' Column lookups ignore case, so "name" finds "Name".
+            newRow.Item("name") = data(1)
+            newRow.Item("quantity") = data(2)
+            newRow.Item("unit price") = data(3)
+            newRow.Item("Description") = data(4)
+
+            dt.Rows.Add(newRow)
+
+        End While
+        reader.Close()
+
+        DataGridView2.DataSource = dt
+
+
+    End Sub
+
+    Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        Me.Close()
+        HomeForm.Show()
+    End Sub
+End Class
