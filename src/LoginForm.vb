@@ -24,6 +24,7 @@ Public Class LoginForm
             MsgBox("Error, User name or password not provided", vbCritical, "Login failed")
 
         Else
+            blnloginfound = False
             Do While objStreamReader.Peek() <> -1
                 strLogin = objStreamReader.ReadLine()
                 linee = strLogin.Split(",")
