@@ -108,8 +108,8 @@ Public Class StockControl
         updatePForm.txtCategory2.Text = DataGridView1.CurrentRow.Cells(2).Value.ToString()
         updatePForm.txtQuantity2.Text = DataGridView1.CurrentRow.Cells(3).Value.ToString()
         updatePForm.txtUP2.Text = DataGridView1.CurrentRow.Cells(4).Value.ToString()
-        updatePForm.txtMaxLev2.Text = DataGridView1.CurrentRow.Cells(5).Value.ToString()
-        updatePForm.txtReordLev2.Text = DataGridView1.CurrentRow.Cells(6).Value.ToString()
+        updatePForm.txtReordLev2.Text = DataGridView1.CurrentRow.Cells(5).Value.ToString()
+        updatePForm.txtMaxLev2.Text = DataGridView1.CurrentRow.Cells(6).Value.ToString()
         Me.Close()
         updatePForm.ShowDialog()
     End Sub
