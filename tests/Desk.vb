@@ -71,6 +71,17 @@ Public Module Desk
         Return Shown(Of HomeForm)()
     End Function
 
+    ''' <summary>Clicks the home form's menu item with that text.</summary>
+    Public Sub Choose(text As String)
+        Dim items = Shown(Of HomeForm)().MenuStrip1.Items.Cast(Of ToolStripMenuItem)
+        items.Concat(items.SelectMany(Function(m) m.DropDownItems.Cast(Of ToolStripMenuItem))).First(Function(i) i.Text = text).PerformClick()
+    End Sub
+
+    ''' <summary>The values of one column in a grid's rows.</summary>
+    Public Function Column(grid As DataGridView, index As Integer) As String()
+        Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(index).Value.ToString()).ToArray()
+    End Function
+
     ''' <summary>Clicks a grid's row as a user does.</summary>
     Public Sub ClickRow(grid As DataGridView, row As Integer)
         grid.CurrentCell = grid.Rows(row).Cells(0)
