@@ -1,0 +1,1 @@
+<%@ Application Language="C#" Inherits="Prototype1.Global_asax" %>
