@@ -11,6 +11,9 @@
         <li><a href="Leader.aspx">Leader board</a></li>
         <li><a href="Feed.aspx">RSS feed</a></li>
         <li><a href="About.aspx">About</a></li>
+        <li><a href="Login.aspx">Log in</a></li>
+        <li><a href="Register.aspx">Register</a></li>
+        <li><a href="ChangePassword.aspx">Change password</a></li>
     </ul>
 </body>
 </html>

@@ -15,14 +15,16 @@ Public Class Browser
         Return Send(New Uri(New Uri(Root), path), Nothing)
     End Function
 
-    ''' <summary>Posts the page's form: its hidden fields, then these name/value pairs.</summary>
+    ''' <summary>Posts the page's form: its hidden fields, then these name/value pairs, where a name
+    ''' stands for the page's field whose name ends in "$" and that name.</summary>
     Public Function Post(ParamArray fields As String()) As String
         Dim form As New Dictionary(Of String, String)
         For Each hidden As Match In Regex.Matches(Page, "<input type=""hidden"" name=""([^""]*)""[^>]*value=""([^""]*)""")
             form(hidden.Groups(1).Value) = WebUtility.HtmlDecode(hidden.Groups(2).Value)
         Next
         For i = 0 To fields.Length - 1 Step 2
-            form(fields(i)) = fields(i + 1)
+            Dim field = Regex.Match(Page, "name=""([^""]*\$" & Regex.Escape(fields(i)) & ")""")
+            form(If(field.Success, field.Groups(1).Value, fields(i))) = fields(i + 1)
         Next
         Dim action = WebUtility.HtmlDecode(Regex.Match(Page, "<form [^>]*action=""([^""]*)""").Groups(1).Value)
         Return Send(New Uri(Url, action), String.Join("&", form.Select(Function(f) f.Key & "=" & Uri.EscapeDataString(f.Value))))
