@@ -34,8 +34,7 @@ Public Class PurchaseOrder2
         While sr.Peek <> -1 OrElse myReaderStock.Peek <> -1
             While myReaderStock.Peek <> -1
 
-                ' Reads the whole order file on the first pass only. Orders must be in the same
-                ' order as their stock records, since k moves on only after a match.
+                ' Reads the whole order file on the first pass only.
                 Do While Not sr.EndOfStream
                     thisline = sr.ReadLine()
                     PO_cut = thisline.Split(","c)  '//splitting items
@@ -48,8 +47,8 @@ Public Class PurchaseOrder2
                 stock = myReaderStock.ReadLine()
                 split = stock.Split(","c)
 
-                If store_ID(k) = split(0) Then '//compare stock id and order ids and if equal make changes
-                    k = k + 1
+                k = Array.IndexOf(store_ID, split(0)) + 1 '//the order for this stock id, counted from 1
+                If k > 0 Then '//compare stock id and order ids and if equal make changes
                     ' Val reads the leading number, so stock "12" plus order "5" gives 17. Text
                     ' that is not a number counts as 0.
                     q = Val(split(3)) + Val(order_qty(k - 1))

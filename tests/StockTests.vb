@@ -197,10 +197,17 @@ Public Class PurchaseOrdersTests
     Public Sub DeliveredAddsTheOrdersToStockAndEmptiesTheOrders()
         Run(Sub()
                 Login("admin", "admin123")
+                Choose("New Order")
+                Dim order = Shown(Of PurchaseOrder)()
+                order.txtPID.Text = "1"
+                order.txtQuantity.Text = "10"
+                order.cmdAdd.PerformClick()
+                order.cmdExit.PerformClick()
                 Choose("Purchase Orders")
                 Dim form = Shown(Of PurchaseOrder2)()
-                Assert.Equal({"Screwdriver"}, Column(form.DataGridView2, 1))
+                Assert.Equal({"Screwdriver", "Hammer"}, Column(form.DataGridView2, 1))
                 form.Button1.PerformClick()
+                Assert.Equal("1,Hammer,Tools,35,7.50,10,50", Lines("StockData.csv")(0))
                 Assert.Equal("2,Screwdriver,Tools,24,3.25,10,40", Lines("StockData.csv")(1))
                 Assert.Equal(5, Lines("StockData.csv").Length)
                 Assert.Empty(Lines("PurchaseOrder.csv"))
