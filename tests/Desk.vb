@@ -71,6 +71,13 @@ Public Module Desk
         Return Shown(Of HomeForm)()
     End Function
 
+    ''' <summary>Logs in as the admin and opens the form behind the home form's menu item with that text.</summary>
+    Public Function OpenAsAdmin(Of T As Form)(item As String) As T
+        Login("admin", "admin123")
+        Choose(item)
+        Return Shown(Of T)()
+    End Function
+
     ''' <summary>Clicks the home form's menu item with that text.</summary>
     Public Sub Choose(text As String)
         Dim items = Shown(Of HomeForm)().MenuStrip1.Items.Cast(Of ToolStripMenuItem)

@@ -1,13 +1,8 @@
 Public Class OrderTests
-    Private Function NewOrderForm() As PurchaseOrder
-        Login("admin", "admin123").NewOrderToolStripMenuItem.PerformClick()
-        Return Shown(Of PurchaseOrder)()
-    End Function
-
     <Fact>
     Public Sub OrderLineIsAppended()
         Run(Sub()
-                Dim form = NewOrderForm()
+                Dim form = OpenAsAdmin(Of PurchaseOrder)("New Order")
                 form.txtPID.Text = "3"
                 form.cmdSearch.PerformClick()
                 Assert.Equal({"Bolts", "0.10"}, {form.txtName.Text, form.txtUP.Text})
@@ -20,7 +15,7 @@ Public Class OrderTests
     <Fact>
     Public Sub UnknownIdOrEmptyQuantityWritesNothing()
         Run(Sub()
-                Dim form = NewOrderForm()
+                Dim form = OpenAsAdmin(Of PurchaseOrder)("New Order")
                 form.txtPID.Text = "99"
                 form.txtQuantity.Text = "5"
                 form.cmdAdd.PerformClick()
@@ -35,8 +30,7 @@ End Class
 
 Public Class AccountTests
     Private Function Save(ParamArray fields As String()) As Createnewaccount
-        Login("admin", "admin123").CreateNewAccountToolStripMenuItem1.PerformClick()
-        Dim form = Shown(Of Createnewaccount)()
+        Dim form = OpenAsAdmin(Of Createnewaccount)("Create/ Edit Account")
         Dim boxes = {form.txtUsername, form.txtPassword, form.txtAccessRights, form.txtEmployeeID, form.txtFirstName, form.txtLastName}
         For i = 0 To 5
             boxes(i).Text = fields(i)

@@ -54,9 +54,7 @@ End Class
 
 Public Class ProductTests
     Private Function ProductForm(ParamArray fields As String()) As NewProductForm
-        Login("admin", "admin123")
-        Choose("Add New Stock")
-        Dim form = Shown(Of NewProductForm)()
+        Dim form = OpenAsAdmin(Of NewProductForm)("Add New Stock")
         Dim boxes = {form.txtPID, form.txtName2, form.txtCategory2, form.txtQuantity2, form.txtUP2, form.txtReordLev2, form.txtMaxLev2}
         For i = 0 To fields.Length - 1
             boxes(i).Text = fields(i)
@@ -89,15 +87,14 @@ Public Class ProductTests
     <Fact>
     Public Sub UpdateFromAClickedStockRowKeepsBothLevels()
         Run(Sub()
-                Login("admin", "admin123")
-                Choose("Stock Page")
+                Dim stock = OpenAsAdmin(Of StockControl)("Stock Page")
                 Later(Sub()
                           Dim form = Shown(Of NewProductForm)()
                           form.txtQuantity2.Text = "14"
                           form.Button1.PerformClick()
                           form.Close()
                       End Sub)
-                ClickRow(Shown(Of StockControl)().DataGridView1, 1)
+                ClickRow(stock.DataGridView1, 1)
                 Assert.Equal("2,Screwdriver,Tools,14,3.25,10,40", Lines("StockData.csv")(1))
             End Sub)
     End Sub
@@ -116,9 +113,7 @@ Public Class StockControlTests
     <Fact>
     Public Sub GridShowsLoadsAndSearchesTheStock()
         Run(Sub()
-                Login("admin", "admin123")
-                Choose("Stock Page")
-                Dim form = Shown(Of StockControl)()
+                Dim form = OpenAsAdmin(Of StockControl)("Stock Page")
                 Assert.Equal({"Hammer", "Screwdriver", "Bolts", "Drill", "Paint"}, Column(form.DataGridView1, 1))
                 File.AppendAllText("StockData.csv", "6,Saw,Tools,7,9.99,5,30" & vbLf)
                 form.cmdLoad.PerformClick()
@@ -135,9 +130,7 @@ End Class
 
 Public Class SaleTests
     Private Function SaleForm(id As String) As NewSale
-        Login("admin", "admin123")
-        Choose("New Sale")
-        Dim form = Shown(Of NewSale)()
+        Dim form = OpenAsAdmin(Of NewSale)("New Sale")
         form.txtID.Text = id
         form.Button1.PerformClick()
         Return form
@@ -196,9 +189,7 @@ Public Class PurchaseOrdersTests
     <Fact>
     Public Sub DeliveredAddsTheOrdersToStockAndEmptiesTheOrders()
         Run(Sub()
-                Login("admin", "admin123")
-                Choose("New Order")
-                Dim order = Shown(Of PurchaseOrder)()
+                Dim order = OpenAsAdmin(Of PurchaseOrder)("New Order")
                 order.txtPID.Text = "1"
                 order.txtQuantity.Text = "10"
                 order.cmdAdd.PerformClick()
@@ -221,9 +212,7 @@ Public Class DeleteAccountsTests
     <Fact>
     Public Sub DeletedUserCanNoLongerLogIn()
         Run(Sub()
-                Login("admin", "admin123")
-                Choose("Delete Accounts")
-                Dim form = Shown(Of DeleteAccounts)()
+                Dim form = OpenAsAdmin(Of DeleteAccounts)("Delete Accounts")
                 Assert.Equal({"admin", "staff"}, Column(form.DataGridView1, 0))
                 ClickRow(form.DataGridView1, 1)
                 Assert.Equal({"staff", "staff123", "False", "2", "Bob", "Jones"},
