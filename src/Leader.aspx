@@ -5,7 +5,7 @@
 <body>
     <form runat="server">
     <h1>Leader board</h1>
-    <asp:GridView ID="GridView1" runat="server" DataSourceID="SqlDataSource4" AutoGenerateColumns="False" DataKeyNames="ID">
+    <asp:GridView ID="GridView1" runat="server" DataSourceID="SqlDataSource4" AutoGenerateColumns="False" DataKeyNames="ID" EnableViewState="false">
         <Columns>
             <asp:BoundField HeaderText="Robot" DataField="Robot_Name" />
             <asp:BoundField HeaderText="Ranking" DataField="Ranking" />

@@ -62,11 +62,26 @@ Public Class SiteTests
         Assert.Contains("id=""Image2"" src=""Pictures/Sparky.jpeg""", site.Post("__EVENTTARGET", "dl_2", "dl_2", "Pictures/Sparky.jpeg"))
     End Sub
 
-    <Fact>
-    Public Sub LeaderListsRobotsByRanking()
-        Dim rows = Regex.Matches(New Browser().Open("Leader.aspx"), "<td>([A-Za-z]+)</td><td>(\d+)</td>").Cast(Of Match)
-        Assert.Equal(Robots.OrderBy(Function(r) r), rows.Select(Function(r) r.Groups(1).Value).OrderBy(Function(r) r))
+    Private Function Board(page As String) As String()
+        Dim rows = Regex.Matches(page, "<td>([A-Za-z]+)</td><td>(\d+)</td>").Cast(Of Match)
         Assert.Equal(rows.Select(Function(r) CInt(r.Groups(2).Value)).OrderByDescending(Function(r) r), rows.Select(Function(r) CInt(r.Groups(2).Value)))
+        Return rows.Select(Function(r) r.Groups(1).Value).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub LeaderListsRobotsByRankingAndRefreshShowsTheStandingsNow()
+        Dim leader As New Browser(), fighter As New Browser()
+        Dim before = Board(leader.Open("Leader.aspx"))
+        Assert.Equal(Robots.OrderBy(Function(r) r), before.OrderBy(Function(r) r))
+        ' The last robot fights itself: it gets a win, a loss and 100 points, until it is no longer last.
+        fighter.Open("Battler.aspx")
+        For i = 1 To 10
+            If Board(New Browser().Open("Leader.aspx")).Last() <> before.Last() Then Exit For
+            fighter.Post("dl_1", $"Pictures/{before.Last()}.jpeg", "dl_2", $"Pictures/{before.Last()}.jpeg", "bt_Select1", "Battle!")
+        Next
+        Dim now = Board(New Browser().Open("Leader.aspx"))
+        Assert.NotEqual(before, now)
+        Assert.Equal(now, Board(leader.Post("Button1", "Refresh")))
     End Sub
 
     <Fact>
