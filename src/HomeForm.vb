@@ -1,6 +1,9 @@
 Public Class HomeForm
     Private Sub LogOutToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LogOutToolStripMenuItem.Click
         LoginForm.Show()
+        ' A click opens this item's own drop-down; Mono would paint it after the form is gone and
+        ' end the program, so it is closed first.
+        LogOutToolStripMenuItem.HideDropDown()
         Me.Close()
     End Sub
 

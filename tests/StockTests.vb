@@ -35,8 +35,12 @@ Public Class HomeTests
     <Fact>
     Public Sub LogOutThenLogInAgainAsAnotherUser()
         Run(Sub()
-                Login("admin", "admin123")
+                ' A click opens the item's own drop-down before its handler runs; the paint that
+                ' follows must leave the program running at its login form.
+                Login("admin", "admin123").LogOutToolStripMenuItem.ShowDropDown()
                 Choose("Log Out ")
+                Application.DoEvents()
+                Assert.NotNull(Shown(Of LoginForm)())
                 Dim home = Login("staff", "staff123")
                 Assert.NotNull(home)
                 Assert.False(home.CreateNewAccountToolStripMenuItem1.Available)
