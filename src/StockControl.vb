@@ -45,6 +45,9 @@ Public Class StockControl
         Loop Until Str Is Nothing
 
         objReader.Close()
+        ' Mono's grid turns its empty new row into AddNew on a search's filter that shows no rows,
+        ' which the filter drops again until the stack overflows; the grid gets no new row.
+        DataGridView1.AllowUserToAddRows = False
         DataGridView1.DataSource = table
     End Sub
 

@@ -128,6 +128,16 @@ Public Class StockControlTests
                 form.TextBox2.Text = "Dr"
                 form.cmdSearchName.PerformClick()
                 Assert.Equal({"Drill"}, Column(form.DataGridView1, 1))
+                ' Two searches that find nothing, then one that finds a row.
+                form.TextBox3.Text = "42"
+                form.cmdSearchID.PerformClick()
+                Assert.Empty(Column(form.DataGridView1, 1))
+                form.TextBox2.Text = "x"
+                form.cmdSearchName.PerformClick()
+                Assert.Empty(Column(form.DataGridView1, 1))
+                form.TextBox3.Text = "4"
+                form.cmdSearchID.PerformClick()
+                Assert.Equal({"Drill"}, Column(form.DataGridView1, 1))
             End Sub)
     End Sub
 End Class
