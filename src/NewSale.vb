@@ -42,9 +42,7 @@ Public Class NewSale
         units = Val(txtUnits.Text)
         unitPrice = Val(txtUP.Text)
         unit2Price = units * unitPrice
-        ' totalprice carries across every Add on this form.
-        totalprice += unit2Price
-        txtTP.Text = totalprice
+        Dim refused As Boolean = False
 
         Dim strfile As String
         strfile = "StockData.csv"
@@ -59,9 +57,8 @@ Public Class NewSale
         Dim sw1 As New StreamWriter(strfile2)
 
 
-        ' The stock row is found by the txtID search box, so that box must still hold the
-        ' product's ID.
-        search = txtID.Text
+        ' The stock row is found by the Product ID box (txtName2), which either search fills.
+        search = txtName2.Text
         Do While sr.Peek <> -1
             line = sr.ReadLine
             item = line.Split(",")
@@ -72,6 +69,7 @@ Public Class NewSale
                 If units > CDbl(item(3)) Then
                     sw1.WriteLine(line)
                     MsgBox("Error")
+                    refused = True
                 Else
                     Dim sub1 As Integer
                     ' Example: stock 10, units 3 gives 7.
@@ -88,6 +86,10 @@ Public Class NewSale
         Loop
         sr.Close()
         sw1.Close()
+        ' totalprice carries across every Add on this form; a refused sale is neither added nor
+        ' written to sales.csv.
+        If Not refused Then totalprice += unit2Price
+        txtTP.Text = totalprice
         ' sw1 must be closed first, or the copy would read an incomplete temp.csv.
         File.Delete("StockData.csv")
         File.Copy("temp.csv", "StockData.csv")
@@ -118,7 +120,7 @@ Public Class NewSale
             sw2.WriteLine(line2)
         Loop
 
-        sw2.WriteLine(sale)
+        If Not refused Then sw2.WriteLine(sale)
 
         sr2.Close()
         sw2.Close()

@@ -185,16 +185,21 @@ Public Class SaleTests
                 form.cmdAdd.PerformClick()
                 Assert.Equal("Error", Messages.Last())
                 Assert.Equal("2,Screwdriver,Tools,4,3.25,10,40", Lines("StockData.csv")(1))
+                Assert.Equal(2, Lines("sales.csv").Length)
+                Assert.Equal(0, Val(form.txtTP.Text))
             End Sub)
     End Sub
 
     <Fact>
-    Public Sub SearchNameFillsTheProductBoxes()
+    Public Sub SearchNameFillsTheProductBoxesAndAddTakesThatItemsStock()
         Run(Sub()
                 Dim form = SaleForm("")
                 form.txtName.Text = "paint"
                 form.Button2.PerformClick()
                 Assert.Equal({"5", "Paint", "Decorating", "12.99"}, {form.txtName2.Text, form.txtID2.Text, form.txtCategory.Text, form.txtUP.Text})
+                form.txtUnits.Text = "2"
+                form.cmdAdd.PerformClick()
+                Assert.Equal("5,Paint,Decorating,28,12.99,10,60", Lines("StockData.csv")(4))
             End Sub)
     End Sub
 End Class
