@@ -50,8 +50,11 @@ Public Class PurchaseOrder2
                 k = Array.IndexOf(store_ID, split(0)) + 1 '//the order for this stock id, counted from 1
                 If k > 0 Then '//compare stock id and order ids and if equal make changes
                     ' Val reads the leading number, so stock "12" plus order "5" gives 17. Text
-                    ' that is not a number counts as 0.
-                    q = Val(split(3)) + Val(order_qty(k - 1))
+                    ' that is not a number counts as 0. Every order line for this id is added.
+                    q = Val(split(3))
+                    For j = 0 To i - 1
+                        If store_ID(j) = split(0) Then q = q + Val(order_qty(j))
+                    Next
 
                     split(0) = split(0)
                     split(1) = split(1)

@@ -212,13 +212,16 @@ Public Class PurchaseOrdersTests
                 order.txtPID.Text = "1"
                 order.txtQuantity.Text = "10"
                 order.cmdAdd.PerformClick()
+                order.txtPID.Text = "2"
+                order.txtQuantity.Text = "5"
+                order.cmdAdd.PerformClick()
                 order.cmdExit.PerformClick()
                 Choose("Purchase Orders")
                 Dim form = Shown(Of PurchaseOrder2)()
-                Assert.Equal({"Screwdriver", "Hammer"}, Column(form.DataGridView2, 1))
+                Assert.Equal({"Screwdriver", "Hammer", "Screwdriver"}, Column(form.DataGridView2, 1))
                 form.Button1.PerformClick()
                 Assert.Equal("1,Hammer,Tools,35,7.50,10,50", Lines("StockData.csv")(0))
-                Assert.Equal("2,Screwdriver,Tools,24,3.25,10,40", Lines("StockData.csv")(1))
+                Assert.Equal("2,Screwdriver,Tools,29,3.25,10,40", Lines("StockData.csv")(1))
                 Assert.Equal(5, Lines("StockData.csv").Length)
                 Assert.Empty(Lines("PurchaseOrder.csv"))
                 form.Button2.PerformClick()
