@@ -47,14 +47,17 @@ Public Class PurchaseOrder2
                 stock = myReaderStock.ReadLine()
                 split = stock.Split(","c)
 
-                k = Array.IndexOf(store_ID, split(0)) + 1 '//the order for this stock id, counted from 1
-                If k > 0 Then '//compare stock id and order ids and if equal make changes
-                    ' Val reads the leading number, so stock "12" plus order "5" gives 17. Text
-                    ' that is not a number counts as 0. Every order line for this id is added.
-                    q = Val(split(3))
-                    For j = 0 To i - 1
-                        If store_ID(j) = split(0) Then q = q + Val(order_qty(j))
-                    Next
+                ' Val reads the leading number, so stock "12" plus order "5" gives 17. Text
+                ' that is not a number counts as 0. Every order line for this id is added; k counts them.
+                q = Val(split(3))
+                k = 0
+                For j = 0 To i - 1
+                    If store_ID(j) = split(0) Then '//compare stock id and order ids
+                        q = q + Val(order_qty(j))
+                        k = k + 1
+                    End If
+                Next
+                If k > 0 Then '//if equal make changes
 
                     split(0) = split(0)
                     split(1) = split(1)
