@@ -42,7 +42,7 @@ Public Class NewSale
         units = Val(txtUnits.Text)
         unitPrice = Val(txtUP.Text)
         unit2Price = units * unitPrice
-        Dim refused As Boolean = False
+        Dim refused As Boolean = True
 
         Dim strfile As String
         strfile = "StockData.csv"
@@ -78,6 +78,7 @@ Public Class NewSale
                     Dim newline As String
                     newline = Join(item, ",")
                     sw1.WriteLine(newline)
+                    refused = False
                     ListBox1.Items.Add(txtName2.Text & " " & txtID2.Text & " " & unit2Price)
 
                 End If
@@ -86,8 +87,8 @@ Public Class NewSale
         Loop
         sr.Close()
         sw1.Close()
-        ' totalprice carries across every Add on this form; a refused sale is neither added nor
-        ' written to sales.csv.
+        ' totalprice carries across every Add on this form; a sale that is refused or matches no
+        ' stock row is neither added nor written to sales.csv.
         If Not refused Then totalprice += unit2Price
         txtTP.Text = totalprice
         ' sw1 must be closed first, or the copy would read an incomplete temp.csv.
@@ -106,14 +107,14 @@ Public Class NewSale
         Dim sw2 As New StreamWriter("salestemp.csv")
 
         ' Example: unit price 2.50 and 3 units give 7.5.
-        sale = txtName2.Text & "," & txtID2.Text & "," & txtUnits.Text & "," & Val(txtUP.Text) * Val(txtUnits.Text) & "," & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
+        sale = txtName2.Text & "," & txtID2.Text & "," & units & "," & Val(txtUP.Text) * units & "," & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
 
         Do While sr2.Peek <> -1
             line2 = sr2.ReadLine
 
-            ' Rows after the first blank line are not copied back.
+            ' A blank line is not copied back.
             If line2 = "" Then
-                Exit Do
+                Continue Do
             End If
 
             item = line2.Split(",")
@@ -137,10 +138,10 @@ Public Class NewSale
     Private Sub cmdSell_Click(sender As Object, e As EventArgs) Handles cmdSell.Click
 
         Dim change, cash As Decimal
-        change = txtChange.Text
-        cash = txtCash.Text
+        change = Val(txtChange.Text)
+        cash = Val(txtCash.Text)
 
-        ListBox1.Items.Add("Price:" & cash)
+        ListBox1.Items.Add("Cash:" & cash)
         ListBox1.Items.Add("Change:" & change)
         ListBox1.Items.Add(TimeOfDay)
         ListBox1.Items.Add(Today)

@@ -13,11 +13,12 @@ Public Class ViewSales
 
         Dim line As String = ""
         Do
-            ' Every line is read as a sale, so the file must have no header row.
+            ' Every line but a blank one is read as a sale, so the file must have no header row.
             line = reader.ReadLine()
             If line Is Nothing Then
                 Exit Do
             End If
+            If line = "" Then Continue Do
             Dim row As DataRow
             ' A line with fewer than five fields throws, and a comma inside a name shifts the
             ' later fields.

@@ -167,7 +167,7 @@ Public Class SaleTests
                 form.Button4.PerformClick()
                 Assert.Equal(7.5D, CDec(form.txtChange.Text))
                 form.cmdSell.PerformClick()
-                Assert.Contains("Price:30", form.ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString()))
+                Assert.Contains("Cash:30", form.ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString()))
                 Assert.Contains("Change:7.5", form.ListBox1.Items.Cast(Of Object).Select(Function(i) i.ToString()))
                 Assert.Equal(6, form.ListBox1.Items.Count)
 
@@ -178,15 +178,57 @@ Public Class SaleTests
     End Sub
 
     <Fact>
-    Public Sub MoreUnitsThanInStockLeavesTheStock()
+    Public Sub FractionalUnitsAreSoldAndRecordedAsTheSameWholeUnits()
+        Run(Sub()
+                Dim form = SaleForm("1")
+                form.txtUnits.Text = "1.6"
+                form.cmdAdd.PerformClick()
+                Assert.Equal("1,Hammer,Tools,23,7.50,10,50", Lines("StockData.csv")(0))
+                Assert.StartsWith("1,Hammer,2,15,", Lines("sales.csv").Last())
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub MoreUnitsThanInStockOrAnUnknownIdSellsNothing()
         Run(Sub()
                 Dim form = SaleForm("2")
                 form.txtUnits.Text = "5"
                 form.cmdAdd.PerformClick()
                 Assert.Equal("Error", Messages.Last())
                 Assert.Equal("2,Screwdriver,Tools,4,3.25,10,40", Lines("StockData.csv")(1))
+                form.txtID.Text = "99"
+                form.Button1.PerformClick()
+                form.txtUnits.Text = "1"
+                form.cmdAdd.PerformClick()
                 Assert.Equal(2, Lines("sales.csv").Length)
                 Assert.Equal(0, Val(form.txtTP.Text))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub SellBeforeCalculateListsNoCashAndNoChange()
+        Run(Sub()
+                Dim form = SaleForm("1")
+                form.cmdSell.PerformClick()
+                Assert.Equal({"Cash:0", "Change:0"}, form.ListBox1.Items.Cast(Of Object).Take(2).Select(Function(i) i.ToString()))
+            End Sub)
+    End Sub
+
+    <Fact>
+    Public Sub BlankLinesInTheSalesFileAreSkipped()
+        Run(Sub()
+                File.AppendAllText("sales.csv", vbLf & "3,Bolts,10,1,2026/12/03 09:00:00" & vbLf & vbLf)
+                Login("admin", "admin123")
+                Choose("View Sales")
+                Assert.Equal({"Hammer", "Paint", "Bolts"}, Column(Shown(Of ViewSales)().DataGridView1, 1))
+                Shown(Of ViewSales)().Button1.PerformClick()
+                Choose("New Sale")
+                Dim form = Shown(Of NewSale)()
+                form.txtID.Text = "1"
+                form.Button1.PerformClick()
+                form.txtUnits.Text = "1"
+                form.cmdAdd.PerformClick()
+                Assert.Equal({"Hammer", "Paint", "Bolts", "Hammer"}, Lines("sales.csv").Select(Function(l) l.Split(","c)(1)))
             End Sub)
     End Sub
 
