@@ -96,6 +96,7 @@ Public Class StockControl
         Loop Until Str Is Nothing
 
         objReader.Close()
+        objReader2.Close()
         DataGridView1.DataSource = table
     End Sub
 
@@ -105,6 +106,9 @@ Public Class StockControl
     End Sub
 
     Private Sub DataGridView1_Click(sender As Object, e As EventArgs) Handles DataGridView1.Click
+        ' A click on a grid that shows no rows, such as after a search that finds nothing, has no
+        ' current row.
+        If DataGridView1.CurrentRow Is Nothing Then Exit Sub
         Dim updatePForm As New NewProductForm()
         updatePForm.txtPID.Text = DataGridView1.CurrentRow.Cells(0).Value.ToString()
         updatePForm.txtName2.Text = DataGridView1.CurrentRow.Cells(1).Value.ToString()

@@ -89,9 +89,9 @@ Public Module Desk
         Return grid.Rows.Cast(Of DataGridViewRow).Where(Function(r) Not r.IsNewRow).Select(Function(r) r.Cells(index).Value.ToString()).ToArray()
     End Function
 
-    ''' <summary>Clicks a grid's row as a user does.</summary>
-    Public Sub ClickRow(grid As DataGridView, row As Integer)
-        grid.CurrentCell = grid.Rows(row).Cells(0)
+    ''' <summary>Clicks a grid's row as a user does; with no row given, clicks the grid as it is.</summary>
+    Public Sub ClickRow(grid As DataGridView, Optional row As Integer = -1)
+        If row >= 0 Then grid.CurrentCell = grid.Rows(row).Cells(0)
         GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(grid, {EventArgs.Empty})
     End Sub
 

@@ -132,6 +132,7 @@ Public Class StockControlTests
                 form.TextBox3.Text = "42"
                 form.cmdSearchID.PerformClick()
                 Assert.Empty(Column(form.DataGridView1, 1))
+                ClickRow(form.DataGridView1)
                 form.TextBox2.Text = "x"
                 form.cmdSearchName.PerformClick()
                 Assert.Empty(Column(form.DataGridView1, 1))
