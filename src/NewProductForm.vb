@@ -8,6 +8,11 @@ Public Class NewProductForm
         txtmaxlev = txtMaxLev2.Text
         txtquantity = txtQuantity2.Text
         'Store data from text boxes
+        ' Fields are separated by commas in StockData.csv, so a field may not hold one.
+        If String.Concat(txtID, txtname, txtcategory, txtup, txtreorderlev, txtmaxlev, txtquantity).Contains(",") Then
+            MsgBox("Error, a field may not contain a comma")
+            Exit Sub
+        End If
 
         Dim filename As String = "StockData.csv"
         ' Throws FileNotFoundException if StockData.csv does not exist; True makes the reader
@@ -91,6 +96,11 @@ Public Class NewProductForm
         txtmaxlev = txtMaxLev2.Text
         txtquantity = txtQuantity2.Text
         'Stores data in variables from the textboxes
+        ' Fields are separated by commas in StockData.csv, so a field may not hold one.
+        If String.Concat(txtID, txtname, txtcategory, txtup, txtreorderlev, txtmaxlev, txtquantity).Contains(",") Then
+            MsgBox("Error, a field may not contain a comma")
+            Exit Sub
+        End If
 
         Dim filename As String = "StockData.csv"
         Dim inFile As New IO.StreamReader(filename, True)

@@ -104,6 +104,18 @@ Public Class ProductTests
     End Sub
 
     <Fact>
+    Public Sub ACommaInAFieldIsRefused()
+        Run(Sub()
+                Dim form = ProductForm("2", "Screwdriver", "Hand, Tools", "40", "3.50", "12", "45")
+                form.cmdSave.PerformClick()
+                form.Button1.PerformClick()
+                Assert.Equal({"Error, a field may not contain a comma", "Error, a field may not contain a comma"}, Messages.Skip(1))
+                Assert.Equal("2,Screwdriver,Tools,4,3.25,10,40", Lines("StockData.csv")(1))
+                Assert.Equal(5, Lines("StockData.csv").Length)
+            End Sub)
+    End Sub
+
+    <Fact>
     Public Sub DeleteRemovesEveryLineWithTheId()
         Run(Sub()
                 File.AppendAllText("StockData.csv", "2,Screwdriver,Tools,1,3.25,10,40" & vbLf)
