@@ -34,10 +34,11 @@ Public Class PurchaseOrder2
         While sr.Peek <> -1 OrElse myReaderStock.Peek <> -1
             While myReaderStock.Peek <> -1
 
-                ' Reads the whole order file on the first pass only.
+                ' Reads the whole order file on the first pass only; the arrays grow to hold each line.
                 Do While Not sr.EndOfStream
                     thisline = sr.ReadLine()
                     PO_cut = thisline.Split(","c)  '//splitting items
+                    ReDim Preserve store_ID(i), order_qty(i)
                     ' Field 0 is the item ID and field 2 is the ordered quantity.
                     store_ID(i) = PO_cut(0)
                     order_qty(i) = PO_cut(2)
@@ -79,10 +80,14 @@ Public Class PurchaseOrder2
                 End If
             End While
 
+            ' One pass reads both files to the end; an empty stock file leaves the order lines unread.
+            Exit While
 
         End While
 
 
+        ' The grid is bound to the order table, so it is unbound before its rows are cleared.
+        DataGridView2.DataSource = Nothing
         DataGridView2.Rows.Clear() '//clear table of information
 
         ' All three files must be closed before they are deleted and replaced below.
@@ -118,7 +123,7 @@ Public Class PurchaseOrder2
 
         ListBox1.Items.Clear()
 
-        ListBox1.Items.Add(thisline)
+        If thisline IsNot Nothing Then ListBox1.Items.Add(thisline)
     End Sub
 
     Private Sub PurchaseOrder2_Load(sender As Object, e As EventArgs) Handles MyBase.Load

@@ -283,6 +283,15 @@ Public Class PurchaseOrdersTests
                 Assert.Equal({"Acme Supplies,1 High Street,London"}, form.ListBox1.Items.Cast(Of String))
             End Sub)
     End Sub
+
+    <Fact>
+    Public Sub DeliveredTakesMoreThanSixteenOrderLines()
+        Run(Sub()
+                File.WriteAllLines("PurchaseOrder.csv", Enumerable.Repeat("3,Bolts,1,0.10,Fixings", 17))
+                OpenAsAdmin(Of PurchaseOrder2)("Purchase Orders").Button1.PerformClick()
+                Assert.Equal("3,Bolts,Fixings,25,0.10,20,500", Lines("StockData.csv")(2))
+            End Sub)
+    End Sub
 End Class
 
 Public Class DeleteAccountsTests
