@@ -57,16 +57,19 @@ Public Class DeleteAccounts
         Dim dataOut As String = "templogin.txt"
         Dim dataWriter As StreamWriter = New StreamWriter(dataOut)
 
-        While LoginRead.Peek() <> -1
-            read = LoginRead.ReadLine()
-            splitter = read.Split(New Char() {","c})
-            If splitter(0) <> TextBox1.Text Then
-                dataWriter.WriteLine(read)
-            End If
-        End While
+        Try
+            While LoginRead.Peek() <> -1
+                read = LoginRead.ReadLine()
+                splitter = read.Split(New Char() {","c})
+                If splitter(0) <> TextBox1.Text Then
+                    dataWriter.WriteLine(read)
+                End If
+            End While
 
-        dataWriter.Close()
-        LoginRead.Close()
+        Finally
+            dataWriter.Close()
+            LoginRead.Close()
+        End Try
 
         System.IO.File.Delete("logindata.txt")
         System.IO.File.Copy("templogin.txt", "logindata.txt")

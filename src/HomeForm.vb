@@ -41,19 +41,22 @@ Public Class HomeForm
         Dim readerSearch As New System.IO.StreamReader(path)
         Dim line As String
         Dim lineComponents(12) As String
-        Do While readerSearch.Peek <> -1 'Until end of file
-            line = readerSearch.ReadLine() 'Read line to string
-            lineComponents = line.Split(",") 'Break line up into its parts
-            ' The file must hold only rows with at least four fields and a numeric fourth field. A
-            ' shorter row or a text quantity, such as a header, throws here. The text is converted
-            ' to a number, so "9" counts as below ten.
-            If lineComponents(3) < 10 Then
-                ' Shows ID, name and quantity and skips field 2, so the row 7,Bolts,M6,4 becomes
-                ' "7 Bolts 4".
-                ListBox1.Items.Add(lineComponents(0) + " " + lineComponents(1) + " " + lineComponents(3))
-            End If
-        Loop
-        readerSearch.Close()
+        Try
+            Do While readerSearch.Peek <> -1 'Until end of file
+                line = readerSearch.ReadLine() 'Read line to string
+                lineComponents = line.Split(",") 'Break line up into its parts
+                ' The file must hold only rows with at least four fields and a numeric fourth field. A
+                ' shorter row or a text quantity, such as a header, throws here. The text is converted
+                ' to a number, so "9" counts as below ten.
+                If lineComponents(3) < 10 Then
+                    ' Shows ID, name and quantity and skips field 2, so the row 7,Bolts,M6,4 becomes
+                    ' "7 Bolts 4".
+                    ListBox1.Items.Add(lineComponents(0) + " " + lineComponents(1) + " " + lineComponents(3))
+                End If
+            Loop
+        Finally
+            readerSearch.Close()
+        End Try
         ' The Delete Accounts handler checks found again, so hiding these items is not the only
         ' guard.
         If found = False Then

@@ -41,6 +41,7 @@ Public Class LoginForm
                         HomeForm.Show()
                         Me.Hide()
                         txtPassword.Text = ""
+                        objStreamReader.Close()
 
                         Exit Sub
                     End If
