@@ -55,20 +55,23 @@ Public Class Battler
         cmd.Parameters.AddWithValue("@f3", winner)
 
         con.Open()
-        cmd.ExecuteNonQuery()
+        Try
+            cmd.ExecuteNonQuery()
 
-        cmd.CommandText = "UPDATE mastTable1 SET Losses = Losses + @f1, Ranking = Ranking + @f2 WHERE ID = @f3"
+            cmd.CommandText = "UPDATE mastTable1 SET Losses = Losses + @f1, Ranking = Ranking + @f2 WHERE ID = @f3"
 
-        cmd.CommandType = CommandType.Text
-        ' Clear the winner's three values before binding the loser's values.
-        cmd.Parameters.Clear()
-        cmd.Parameters.AddWithValue("@f1", 1)
-        cmd.Parameters.AddWithValue("@f2", 0)
-        ' If both lists select the same robot, that one row gets both a win and a loss.
-        cmd.Parameters.AddWithValue("@f3", loser)
+            cmd.CommandType = CommandType.Text
+            ' Clear the winner's three values before binding the loser's values.
+            cmd.Parameters.Clear()
+            cmd.Parameters.AddWithValue("@f1", 1)
+            cmd.Parameters.AddWithValue("@f2", 0)
+            ' If both lists select the same robot, that one row gets both a win and a loss.
+            cmd.Parameters.AddWithValue("@f3", loser)
 
-        cmd.ExecuteNonQuery()
-        con.Close()
+            cmd.ExecuteNonQuery()
+        Finally
+            con.Close()
+        End Try
         lbl.Text = "The Winner!!!"
 
 

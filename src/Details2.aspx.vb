@@ -26,8 +26,11 @@ Public Class Details2
         ' form, cookies and server variables.
         dataCommand.Parameters.AddWithValue("@f4", Request.Params("ID"))
         dataConnection.Open()
-        dataCommand.ExecuteNonQuery()
-        dataConnection.Close()
+        Try
+            dataCommand.ExecuteNonQuery()
+        Finally
+            dataConnection.Close()
+        End Try
     End Sub
     Protected Sub ImgButton1_click(ByVal sender As Object, ByVal e As System.Web.UI.ImageClickEventArgs) Handles ImgButton1.Click
 
@@ -46,8 +49,11 @@ Public Class Details2
         dataCommand.Parameters.AddWithValue("@f1", Request.Params("ID"))
 
         dataConnection.Open()
-        dataCommand.ExecuteNonQuery()
-        dataConnection.Close()
+        Try
+            dataCommand.ExecuteNonQuery()
+        Finally
+            dataConnection.Close()
+        End Try
 
         ' The image is set only after the update returns, so a failed update leaves the old image.
         img_Thumb.ImageUrl = "Pictures/Thumbs.jpeg"
