@@ -26,15 +26,16 @@ Public Class Feed
         Dim dr As OleDbDataReader = dataCommand.ExecuteReader()
 
 
-        rss.WriteElementString("iRobotics", "RSS News Feed")
+        rss.WriteElementString("title", "iRobotics RSS News Feed")
         rss.WriteElementString("link", "cvcvv")
         rss.WriteElementString("description", "iRobotics. A unique website for lovers of Robots.Let the battle commence!!!")
         rss.WriteElementString("language", "en-uk")
         ' In RSS 2.0, ttl is in minutes, so readers may cache the feed for one minute.
         rss.WriteElementString("ttl", "1")
         rss.WriteElementString("image", "dddf")
-        ' The R format is the RFC 1123 date form that RSS date fields use.
-        rss.WriteElementString("lastBuildDate", String.Format("{0:R}", DateTime.Now))
+        ' The R format is the RFC 1123 date form that RSS date fields use; it labels the time GMT
+        ' and does not convert it, so the time is taken in UTC.
+        rss.WriteElementString("lastBuildDate", String.Format("{0:R}", DateTime.UtcNow))
 
         ' One item is written per row; an empty table gives a channel with no items.
         While dr.Read()

@@ -89,6 +89,7 @@ Public Class SiteTests
         Dim feed As New XmlDocument()
         feed.LoadXml(New Browser().Open("Feed.aspx").TrimStart(ChrW(&HFEFF)))
         Assert.Equal("2.0", feed.DocumentElement.GetAttribute("version"))
+        Assert.Equal("iRobotics RSS News Feed", feed.SelectSingleNode("/rss/channel/title")?.InnerText)
         Assert.Equal(Robots, feed.SelectNodes("/rss/channel/item/title").Cast(Of XmlNode).Select(Function(t) t.InnerText))
     End Sub
 End Class
