@@ -191,13 +191,15 @@ Public Class SaleTests
     End Sub
 
     <Fact>
-    Public Sub FractionalUnitsAreSoldAndRecordedAsTheSameWholeUnits()
+    Public Sub FractionalUnitsAreRecordedAsTheWholeUnitsTakenAndViewSalesShowsThem()
         Run(Sub()
                 Dim form = SaleForm("1")
                 form.txtUnits.Text = "1.6"
                 form.cmdAdd.PerformClick()
                 Assert.Equal("1,Hammer,Tools,23,7.50,10,50", Lines("StockData.csv")(0))
-                Assert.StartsWith("1,Hammer,2,15,", Lines("sales.csv").Last())
+                form.Button3.PerformClick()
+                Choose("View Sales")
+                Assert.Equal({"2", "1", "2"}, Column(Shown(Of ViewSales)().DataGridView1, 2))
             End Sub)
     End Sub
 
