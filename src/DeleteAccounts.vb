@@ -13,29 +13,32 @@ Public Class DeleteAccounts
         NewDataTable.Columns.Add("First Name", Type.GetType("System.String"))
         NewDataTable.Columns.Add("Last Name", Type.GetType("System.String"))
         read = ""
-        Do
-            read = LoginRead.ReadLine()
-            If read Is Nothing Then
-                Exit Do
-            Else
-                Dim splitter As String = read
-                Dim bits As String() = splitter.Split(New Char() {","c})
-                Dim row As DataRow
-                row = NewDataTable.NewRow
+        Try
+            Do
+                read = LoginRead.ReadLine()
+                If read Is Nothing Then
+                    Exit Do
+                Else
+                    Dim splitter As String = read
+                    Dim bits As String() = splitter.Split(New Char() {","c})
+                    Dim row As DataRow
+                    row = NewDataTable.NewRow
 
-                row("Username") = bits(0)
-                row("Password") = bits(1)
+                    row("Username") = bits(0)
+                    row("Password") = bits(1)
 
-                row("Access Rights") = bits(2)
+                    row("Access Rights") = bits(2)
 
-                row("Employee ID") = bits(3)
-                row("First Name") = bits(4)
-                row("Last Name") = bits(5)
+                    row("Employee ID") = bits(3)
+                    row("First Name") = bits(4)
+                    row("Last Name") = bits(5)
 
-                NewDataTable.Rows.Add(row)
-            End If
-        Loop
-        LoginRead.Close()
+                    NewDataTable.Rows.Add(row)
+                End If
+            Loop
+        Finally
+            LoginRead.Close()
+        End Try
         DataGridView1.DataSource = NewDataTable
 
     End Sub

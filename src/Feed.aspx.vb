@@ -23,40 +23,42 @@ Public Class Feed
         Dim dataCommand As New OleDbCommand(SQLString, dataConnection)
         dataCommand.CommandType = CommandType.Text
         dataCommand.Connection.Open()
-        Dim dr As OleDbDataReader = dataCommand.ExecuteReader()
+        Try
+            Dim dr As OleDbDataReader = dataCommand.ExecuteReader()
 
 
-        rss.WriteElementString("title", "iRobotics RSS News Feed")
-        rss.WriteElementString("link", "cvcvv")
-        rss.WriteElementString("description", "iRobotics. A unique website for lovers of Robots.Let the battle commence!!!")
-        rss.WriteElementString("language", "en-uk")
-        ' In RSS 2.0, ttl is in minutes, so readers may cache the feed for one minute.
-        rss.WriteElementString("ttl", "1")
-        rss.WriteElementString("image", "dddf")
-        ' The R format is the RFC 1123 date form that RSS date fields use; it labels the time GMT
-        ' and does not convert it, so the time is taken in UTC.
-        rss.WriteElementString("lastBuildDate", String.Format("{0:R}", DateTime.UtcNow))
+            rss.WriteElementString("title", "iRobotics RSS News Feed")
+            rss.WriteElementString("link", "cvcvv")
+            rss.WriteElementString("description", "iRobotics. A unique website for lovers of Robots.Let the battle commence!!!")
+            rss.WriteElementString("language", "en-uk")
+            ' In RSS 2.0, ttl is in minutes, so readers may cache the feed for one minute.
+            rss.WriteElementString("ttl", "1")
+            rss.WriteElementString("image", "dddf")
+            ' The R format is the RFC 1123 date form that RSS date fields use; it labels the time GMT
+            ' and does not convert it, so the time is taken in UTC.
+            rss.WriteElementString("lastBuildDate", String.Format("{0:R}", DateTime.UtcNow))
 
-        ' One item is written per row; an empty table gives a channel with no items.
-        While dr.Read()
-            rss.WriteStartElement("item")
-            rss.WriteElementString("title", dr("Robot_Name").ToString())
-            rss.WriteElementString("description", "One of our Famous Robots has been added for battle")
-            ' A null DateTimeAdded formats as an empty pubDate.
-            rss.WriteElementString("pubDate", String.Format("{0:R}", dr("DateTimeAdded")))
+            ' One item is written per row; an empty table gives a channel with no items.
+            While dr.Read()
+                rss.WriteStartElement("item")
+                rss.WriteElementString("title", dr("Robot_Name").ToString())
+                rss.WriteElementString("description", "One of our Famous Robots has been added for battle")
+                ' A null DateTimeAdded formats as an empty pubDate.
+                rss.WriteElementString("pubDate", String.Format("{0:R}", dr("DateTimeAdded")))
+                rss.WriteEndElement()
+            End While
+
+            ' These close channel, then rss, in reverse order of opening.
             rss.WriteEndElement()
-        End While
+            rss.WriteEndElement()
+            rss.WriteEndDocument()
 
-        ' These close channel, then rss, in reverse order of opening.
-        rss.WriteEndElement()
-        rss.WriteEndElement()
-        rss.WriteEndDocument()
-
-        rss.Flush()
-        rss.Close()
-
-        dataCommand.Connection.Close()
-        dataConnection.Close()
+            rss.Flush()
+            rss.Close()
+        Finally
+            dataCommand.Connection.Close()
+            dataConnection.Close()
+        End Try
 
         ' Response.End stops the page, so all cleanup must come before it.
         Response.End()

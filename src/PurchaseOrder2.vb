@@ -31,69 +31,71 @@ Public Class PurchaseOrder2
 
         '//if criteria met delivery quantity added to current stock quantity (stock data file is updated)
 
-        While sr.Peek <> -1 OrElse myReaderStock.Peek <> -1
-            While myReaderStock.Peek <> -1
+        Try
+            While sr.Peek <> -1 OrElse myReaderStock.Peek <> -1
+                While myReaderStock.Peek <> -1
 
-                ' Reads the whole order file on the first pass only; the arrays grow to hold each line.
-                Do While Not sr.EndOfStream
-                    thisline = sr.ReadLine()
-                    PO_cut = thisline.Split(","c)  '//splitting items
-                    ReDim Preserve store_ID(i), order_qty(i)
-                    ' Field 0 is the item ID and field 2 is the ordered quantity.
-                    store_ID(i) = PO_cut(0)
-                    order_qty(i) = PO_cut(2)
-                    i = i + 1
-                Loop
+                    ' Reads the whole order file on the first pass only; the arrays grow to hold each line.
+                    Do While Not sr.EndOfStream
+                        thisline = sr.ReadLine()
+                        PO_cut = thisline.Split(","c)  '//splitting items
+                        ReDim Preserve store_ID(i), order_qty(i)
+                        ' Field 0 is the item ID and field 2 is the ordered quantity.
+                        store_ID(i) = PO_cut(0)
+                        order_qty(i) = PO_cut(2)
+                        i = i + 1
+                    Loop
 
-                stock = myReaderStock.ReadLine()
-                split = stock.Split(","c)
+                    stock = myReaderStock.ReadLine()
+                    split = stock.Split(","c)
 
-                ' Val reads the leading number, so stock "12" plus order "5" gives 17. Text
-                ' that is not a number counts as 0. Every order line for this id is added; k counts them.
-                q = Val(split(3))
-                k = 0
-                For j = 0 To i - 1
-                    If store_ID(j) = split(0) Then '//compare stock id and order ids
-                        q = q + Val(order_qty(j))
-                        k = k + 1
+                    ' Val reads the leading number, so stock "12" plus order "5" gives 17. Text
+                    ' that is not a number counts as 0. Every order line for this id is added; k counts them.
+                    q = Val(split(3))
+                    k = 0
+                    For j = 0 To i - 1
+                        If store_ID(j) = split(0) Then '//compare stock id and order ids
+                            q = q + Val(order_qty(j))
+                            k = k + 1
+                        End If
+                    Next
+                    If k > 0 Then '//if equal make changes
+
+                        split(0) = split(0)
+                        split(1) = split(1)
+                        split(2) = split(2)
+                        ' Field 3 of a stock record holds the quantity on hand.
+                        split(3) = q
+                        split(4) = split(4)
+
+                        split(5) = split(5)
+                        split(6) = split(6)
+
+                        result = Join(split, ",")
+
+                        myWriteStock.WriteLine(result)  '//write out changed record to temp file
+                    Else
+                        ' Every stock line goes to temp.csv, so it stays a full copy of the stock
+                        ' table.
+                        myWriteStock.WriteLine(stock)  '//if no changes write to temp file whole stock record
                     End If
-                Next
-                If k > 0 Then '//if equal make changes
+                End While
 
-                    split(0) = split(0)
-                    split(1) = split(1)
-                    split(2) = split(2)
-                    ' Field 3 of a stock record holds the quantity on hand.
-                    split(3) = q
-                    split(4) = split(4)
+                ' One pass reads both files to the end; an empty stock file leaves the order lines unread.
+                Exit While
 
-                    split(5) = split(5)
-                    split(6) = split(6)
-
-                    result = Join(split, ",")
-
-                    myWriteStock.WriteLine(result)  '//write out changed record to temp file
-                Else
-                    ' Every stock line goes to temp.csv, so it stays a full copy of the stock
-                    ' table.
-                    myWriteStock.WriteLine(stock)  '//if no changes write to temp file whole stock record
-                End If
             End While
 
-            ' One pass reads both files to the end; an empty stock file leaves the order lines unread.
-            Exit While
 
-        End While
-
-
-        ' The grid is bound to the order table, so it is unbound before its rows are cleared.
-        DataGridView2.DataSource = Nothing
-        DataGridView2.Rows.Clear() '//clear table of information
-
-        ' All three files must be closed before they are deleted and replaced below.
-        sr.Close()
-        myWriteStock.Close()
-        myReaderStock.Close()
+            ' The grid is bound to the order table, so it is unbound before its rows are cleared.
+            DataGridView2.DataSource = Nothing
+            DataGridView2.Rows.Clear() '//clear table of information
+        Finally
+            ' All three files must be closed before they are deleted and replaced below.
+            sr.Close()
+            myWriteStock.Close()
+            myReaderStock.Close()
+        End Try
 
         File.Delete("PurchaseOrder.csv")    '//delete original file
         File.Delete("StockData.csv")
@@ -140,27 +142,30 @@ Public Class PurchaseOrder2
         dt.Columns.Add("Unit Price", Type.GetType("System.String"))
         dt.Columns.Add("Description", Type.GetType("System.String"))
 
-        While reader.Peek() <> -1
-            Dim line As String = reader.ReadLine()
-            If line Is Nothing Then
-                Exit While
-            End If
+        Try
+            While reader.Peek() <> -1
+                Dim line As String = reader.ReadLine()
+                If line Is Nothing Then
+                    Exit While
+                End If
 
-            Dim data As String() = line.Split(","c)
-            'adding new rows to data table
-            Dim newRow As DataRow = dt.NewRow()
+                Dim data As String() = line.Split(","c)
+                'adding new rows to data table
+                Dim newRow As DataRow = dt.NewRow()
 
-            newRow.Item("ID") = data(0)
-            ' Column lookups ignore case, so "name" finds "Name".
-            newRow.Item("name") = data(1)
-            newRow.Item("quantity") = data(2)
-            newRow.Item("unit price") = data(3)
-            newRow.Item("Description") = data(4)
+                newRow.Item("ID") = data(0)
+                ' Column lookups ignore case, so "name" finds "Name".
+                newRow.Item("name") = data(1)
+                newRow.Item("quantity") = data(2)
+                newRow.Item("unit price") = data(3)
+                newRow.Item("Description") = data(4)
 
-            dt.Rows.Add(newRow)
+                dt.Rows.Add(newRow)
 
-        End While
-        reader.Close()
+            End While
+        Finally
+            reader.Close()
+        End Try
 
         DataGridView2.DataSource = dt
 

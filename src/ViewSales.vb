@@ -12,28 +12,31 @@ Public Class ViewSales
         dt.Columns.Add("Date/Time", Type.GetType("System.DateTime"))
 
         Dim line As String = ""
-        Do
-            ' Every line but a blank one is read as a sale, so the file must have no header row.
-            line = reader.ReadLine()
-            If line Is Nothing Then
-                Exit Do
-            End If
-            If line = "" Then Continue Do
-            Dim row As DataRow
-            ' A line with fewer than five fields throws, and a comma inside a name shifts the
-            ' later fields.
-            Dim values As String() = line.Split(New Char() {","})
-            row = dt.NewRow
-            ' Lookup ignores case here, so "ID" finds "Id". Each string is converted to its
-            ' column's type, so a field that won't parse throws.
-            row.Item("ID") = values(0)
-            row.Item("name") = values(1)
-            row.Item("quantity") = values(2)
-            row.Item("unit price") = values(3)
-            row.Item("Date/Time") = values(4)
-            dt.Rows.Add(row)
-        Loop
-        reader.Close()
+        Try
+            Do
+                ' Every line but a blank one is read as a sale, so the file must have no header row.
+                line = reader.ReadLine()
+                If line Is Nothing Then
+                    Exit Do
+                End If
+                If line = "" Then Continue Do
+                Dim row As DataRow
+                ' A line with fewer than five fields throws, and a comma inside a name shifts the
+                ' later fields.
+                Dim values As String() = line.Split(New Char() {","})
+                row = dt.NewRow
+                ' Lookup ignores case here, so "ID" finds "Id". Each string is converted to its
+                ' column's type, so a field that won't parse throws.
+                row.Item("ID") = values(0)
+                row.Item("name") = values(1)
+                row.Item("quantity") = values(2)
+                row.Item("unit price") = values(3)
+                row.Item("Date/Time") = values(4)
+                dt.Rows.Add(row)
+            Loop
+        Finally
+            reader.Close()
+        End Try
         DataGridView1.DataSource = dt
     End Sub
     'button return to home screen
