@@ -8,11 +8,7 @@ Public Class NewProductForm
         txtmaxlev = txtMaxLev2.Text
         txtquantity = txtQuantity2.Text
         'Store data from text boxes
-        ' Fields are separated by commas in StockData.csv, so a field may not hold one.
-        If String.Concat(txtID, txtname, txtcategory, txtup, txtreorderlev, txtmaxlev, txtquantity).Contains(",") Then
-            MsgBox("Error, a field may not contain a comma")
-            Exit Sub
-        End If
+        If CommaRefused() Then Exit Sub
 
         Dim filename As String = "StockData.csv"
         ' Throws FileNotFoundException if StockData.csv does not exist; True makes the reader
@@ -96,11 +92,7 @@ Public Class NewProductForm
         txtmaxlev = txtMaxLev2.Text
         txtquantity = txtQuantity2.Text
         'Stores data in variables from the textboxes
-        ' Fields are separated by commas in StockData.csv, so a field may not hold one.
-        If String.Concat(txtID, txtname, txtcategory, txtup, txtreorderlev, txtmaxlev, txtquantity).Contains(",") Then
-            MsgBox("Error, a field may not contain a comma")
-            Exit Sub
-        End If
+        If CommaRefused() Then Exit Sub
 
         Dim filename As String = "StockData.csv"
         Dim inFile As New IO.StreamReader(filename, True)
@@ -177,4 +169,13 @@ Public Class NewProductForm
         'Delete StockData and replace it with Temp
         MsgBox("Item removed from file")
     End Sub
+
+    ' Fields are separated by commas in StockData.csv, so a field may not hold one; True when one does.
+    Private Function CommaRefused() As Boolean
+        If String.Concat(txtID, txtname, txtcategory, txtup, txtreorderlev, txtmaxlev, txtquantity).Contains(",") Then
+            MsgBox("Error, a field may not contain a comma")
+            Return True
+        End If
+        Return False
+    End Function
 End Class
