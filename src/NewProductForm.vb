@@ -129,8 +129,8 @@ Public Class NewProductForm
         outFile.Close()
         'Close files
 
-        IO.File.Create("PurchaseOrder.csv").Close()
-        'Create a purchase order for the item
+        If Not IO.File.Exists("PurchaseOrder.csv") Then IO.File.Create("PurchaseOrder.csv").Close()
+        'Create the purchase order file where there is none; the orders it holds stay
 
         IO.File.Delete("StockData.csv")
         IO.File.Copy("temp.csv", "StockData.csv")

@@ -85,6 +85,7 @@ Public Class ProductTests
                 ProductForm("2", "Screwdriver", "Hand Tools", "40", "3.50", "12", "45").Button1.PerformClick()
                 Assert.Equal("2,Screwdriver,Hand Tools,40,3.50,12,45", Lines("StockData.csv")(1))
                 Assert.Equal(5, Lines("StockData.csv").Length)
+                Assert.Equal({"2,Screwdriver,20,3.25,Tools"}, Lines("PurchaseOrder.csv"))
             End Sub)
     End Sub
 
