@@ -57,9 +57,9 @@ Public Class HomeForm
         Finally
             readerSearch.Close()
         End Try
-        ' The Delete Accounts handler checks found again, so hiding these items is not the only
+        ' The Delete Accounts handler checks accessrights3 again, so hiding these items is not the only
         ' guard.
-        If found = False Then
+        If accessrights3 = False Then
             Me.PasswordChangeToolStripMenuItem.Visible = False
             Me.CreateNewAccountToolStripMenuItem1.Visible = False
         End If
@@ -80,7 +80,7 @@ Public Class HomeForm
 
     Private Sub PasswordChangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasswordChangeToolStripMenuItem.Click
 
-        If found = True Then
+        If accessrights3 = True Then
             DeleteAccounts.Show()
             Me.Hide()
         Else

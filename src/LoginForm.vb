@@ -37,7 +37,7 @@ Public Class LoginForm
                         blnloginfound = True
                         txtusername3 = linee(0)
                         txtpassword3 = linee(1)
-                        found = linee(2)
+                        accessrights3 = linee(2)
                         HomeForm.Show()
                         Me.Hide()
                         txtPassword.Text = ""

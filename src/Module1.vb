@@ -2,7 +2,6 @@ Module Module1
 #Region "variables"
     Public txtID As Integer
     Public txtname, txtcategory, txtup, txtreorderlev, txtmaxlev, txtquantity, txtUsername2, POnum As String
-    Public found As Boolean
     Public array5(10) As String
     Public blnloginfound As Boolean
     Public txtusername3 As String
