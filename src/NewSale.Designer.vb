@@ -68,17 +68,17 @@ Partial Class NewSale
         '
         'txtID2
         '
-        Me.txtID2.Location = New System.Drawing.Point(300, 82)
+        Me.txtID2.Location = New System.Drawing.Point(300, 55)
         Me.txtID2.Name = "txtID2"
         Me.txtID2.Size = New System.Drawing.Size(100, 20)
-        Me.txtID2.TabIndex = 3
+        Me.txtID2.TabIndex = 4
         '
         'txtName2
         '
-        Me.txtName2.Location = New System.Drawing.Point(300, 55)
+        Me.txtName2.Location = New System.Drawing.Point(300, 82)
         Me.txtName2.Name = "txtName2"
         Me.txtName2.Size = New System.Drawing.Size(100, 20)
-        Me.txtName2.TabIndex = 4
+        Me.txtName2.TabIndex = 3
         '
         'txtCategory
         '

@@ -25,10 +25,8 @@ Public Class NewSale
             ' Case-insensitive match, and the loop does not stop, so the last matching row fills
             ' the boxes.
             If UCase(item(0)) = UCase(search) Then
-                txtID2.Text = item(1)
-                ' txtName2 sits beside the "Product ID" label and gets column 0; txtID2 sits
-                ' beside "Product Name" and gets column 1.
-                txtName2.Text = item(0)
+                txtID2.Text = item(0)
+                txtName2.Text = item(1)
                 txtCategory.Text = item(2)
                 txtUP.Text = item(4)
             End If
@@ -57,8 +55,8 @@ Public Class NewSale
         Dim sw1 As New StreamWriter(strfile2)
 
 
-        ' The stock row is found by the Product ID box (txtName2), which either search fills.
-        search = txtName2.Text
+        ' The stock row is found by the Product ID box (txtID2), which either search fills.
+        search = txtID2.Text
         Do While sr.Peek <> -1
             line = sr.ReadLine
             item = line.Split(",")
@@ -79,7 +77,7 @@ Public Class NewSale
                     newline = Join(item, ",")
                     sw1.WriteLine(newline)
                     refused = False
-                    ListBox1.Items.Add(txtName2.Text & " " & txtID2.Text & " " & unit2Price)
+                    ListBox1.Items.Add(txtID2.Text & " " & txtName2.Text & " " & unit2Price)
 
                 End If
 
@@ -107,7 +105,7 @@ Public Class NewSale
         Dim sw2 As New StreamWriter("salestemp.csv")
 
         ' Example: unit price 2.50 and 3 units give 7.5.
-        sale = txtName2.Text & "," & txtID2.Text & "," & units & "," & Val(txtUP.Text) * units & "," & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
+        sale = txtID2.Text & "," & txtName2.Text & "," & units & "," & Val(txtUP.Text) * units & "," & DateTime.Now.ToString("yyyy/MM/dd HH:mm:ss")
 
         Do While sr2.Peek <> -1
             line2 = sr2.ReadLine
@@ -182,8 +180,8 @@ Public Class NewSale
             line = sr.ReadLine
             item = line.Split(",")
             If UCase(item(1)) = UCase(search) Then
-                txtID2.Text = item(1)
-                txtName2.Text = item(0)
+                txtID2.Text = item(0)
+                txtName2.Text = item(1)
                 txtCategory.Text = item(2)
                 txtUP.Text = item(4)
             End If

@@ -168,7 +168,7 @@ Public Class SaleTests
     Public Sub SaleTakesStockRecordsItAndGivesChange()
         Run(Sub()
                 Dim form = SaleForm("1")
-                Assert.Equal({"1", "Hammer", "Tools", "7.50"}, {form.txtName2.Text, form.txtID2.Text, form.txtCategory.Text, form.txtUP.Text})
+                Assert.Equal({"1", "Hammer", "Tools", "7.50"}, {form.txtID2.Text, form.txtName2.Text, form.txtCategory.Text, form.txtUP.Text})
                 form.txtUnits.Text = "2"
                 form.cmdAdd.PerformClick()
                 Assert.Equal("1,Hammer,Tools,23,7.50,10,50", Lines("StockData.csv")(0))
@@ -254,7 +254,7 @@ Public Class SaleTests
                 Dim form = SaleForm("")
                 form.txtName.Text = "paint"
                 form.Button2.PerformClick()
-                Assert.Equal({"5", "Paint", "Decorating", "12.99"}, {form.txtName2.Text, form.txtID2.Text, form.txtCategory.Text, form.txtUP.Text})
+                Assert.Equal({"5", "Paint", "Decorating", "12.99"}, {form.txtID2.Text, form.txtName2.Text, form.txtCategory.Text, form.txtUP.Text})
                 form.txtUnits.Text = "2"
                 form.cmdAdd.PerformClick()
                 Assert.Equal("5,Paint,Decorating,28,12.99,10,60", Lines("StockData.csv")(4))
