@@ -24,7 +24,7 @@ Partial Class HomeForm
     Private Sub InitializeComponent()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.PasswordChangeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DeleteAccountsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CreateNewAccountToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.StockControlToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.AddNewStockToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -55,16 +55,16 @@ Partial Class HomeForm
         '
         'ToolStripMenuItem1
         '
-        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PasswordChangeToolStripMenuItem, Me.CreateNewAccountToolStripMenuItem1})
+        Me.ToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.DeleteAccountsToolStripMenuItem, Me.CreateNewAccountToolStripMenuItem1})
         Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
         Me.ToolStripMenuItem1.Size = New System.Drawing.Size(52, 20)
         Me.ToolStripMenuItem1.Text = "Home"
         '
-        'PasswordChangeToolStripMenuItem
+        'DeleteAccountsToolStripMenuItem
         '
-        Me.PasswordChangeToolStripMenuItem.Name = "PasswordChangeToolStripMenuItem"
-        Me.PasswordChangeToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
-        Me.PasswordChangeToolStripMenuItem.Text = "Delete Accounts"
+        Me.DeleteAccountsToolStripMenuItem.Name = "DeleteAccountsToolStripMenuItem"
+        Me.DeleteAccountsToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
+        Me.DeleteAccountsToolStripMenuItem.Text = "Delete Accounts"
         '
         'CreateNewAccountToolStripMenuItem1
         '
@@ -190,6 +190,6 @@ Partial Class HomeForm
     Friend WithEvents ViewSalesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NewSaleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
-    Friend WithEvents PasswordChangeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DeleteAccountsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CreateNewAccountToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
 End Class

@@ -60,7 +60,7 @@ Public Class HomeForm
         ' The Delete Accounts handler checks accessrights3 again, so hiding these items is not the only
         ' guard.
         If accessrights3 = False Then
-            Me.PasswordChangeToolStripMenuItem.Visible = False
+            Me.DeleteAccountsToolStripMenuItem.Visible = False
             Me.CreateNewAccountToolStripMenuItem1.Visible = False
         End If
     End Sub
@@ -78,7 +78,7 @@ Public Class HomeForm
         Me.Hide()
     End Sub
 
-    Private Sub PasswordChangeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PasswordChangeToolStripMenuItem.Click
+    Private Sub DeleteAccountsToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles DeleteAccountsToolStripMenuItem.Click
 
         If accessrights3 = True Then
             DeleteAccounts.Show()

@@ -9,7 +9,7 @@ Public Class HomeTests
     Public Sub UserWithoutRightsDoesNotSeeAccountItems()
         Run(Sub()
                 Dim home = Login("staff", "staff123")
-                Assert.False(home.PasswordChangeToolStripMenuItem.Available)
+                Assert.False(home.DeleteAccountsToolStripMenuItem.Available)
                 Assert.False(home.CreateNewAccountToolStripMenuItem1.Available)
                 Assert.True(home.NewOrderToolStripMenuItem.Available)
             End Sub)
