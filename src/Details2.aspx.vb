@@ -9,7 +9,7 @@ Public Class Details2
 
     Protected Sub Butt1_Click(ByVal sender As Object, ByVal e As EventArgs) Handles Butt1.Click
         ' The signed-in user's name is stored as the comment's Author.
-        Dim role As String = Page.User.Identity.Name
+        Dim author As String = Page.User.Identity.Name
 
         Dim dataConnection As New OleDbConnection(ConfigurationManager.ConnectionStrings("roboticsConnectionString").ConnectionString)
         Dim SQLString As String = "Insert into Comments(Author,Comment,Title,RobotFCKID) Values (@f1,@f2,@f3,@f4)"
@@ -19,7 +19,7 @@ Public Class Details2
 
         ' OLE DB binds these parameters by position, not by name, so the order of these calls must
         ' match the order of the placeholders in the SQL.
-        dataCommand.Parameters.AddWithValue("@f1", role)
+        dataCommand.Parameters.AddWithValue("@f1", author)
         dataCommand.Parameters.AddWithValue("@f2", tb_Comment.Text)
         dataCommand.Parameters.AddWithValue("@f3", tb_Title.Text)
         ' RobotFCKID is taken from the ID request value, which is looked up in the query string,
