@@ -29,17 +29,17 @@ Public Class StockControl
                 Dim row As DataRow
                 ' Fields are positional and every line is treated as data. A line with fewer than
                 ' seven values throws, and a comma inside a value shifts the later fields.
-                Dim CustomerData As String() = Str.Split(",")
+                Dim StockData As String() = Str.Split(",")
                 row = table.NewRow()
                 ' Column lookup by name ignores case here, so "ID" matches "Id". The string is
                 ' converted to the column's type, so a non-numeric quantity or price throws.
-                row.Item("ID") = CustomerData(0)
-                row.Item("name") = CustomerData(1)
-                row.Item("category") = CustomerData(2)
-                row.Item("quantity") = CustomerData(3)
-                row.Item("unit price") = CustomerData(4)
-                row.Item("Reorder Level") = CustomerData(5)
-                row.Item("Max Level") = CustomerData(6)
+                row.Item("ID") = StockData(0)
+                row.Item("name") = StockData(1)
+                row.Item("category") = StockData(2)
+                row.Item("quantity") = StockData(3)
+                row.Item("unit price") = StockData(4)
+                row.Item("Reorder Level") = StockData(5)
+                row.Item("Max Level") = StockData(6)
                 table.Rows.Add(row)
             End If
         Loop Until Str Is Nothing
@@ -57,7 +57,7 @@ Public Class StockControl
         Dim filename As String
         filename = "StockData.csv"
         Dim objReader = New StreamReader(filename)
-        ' create datatable to hold the customer data from the csv file
+        ' create datatable to hold the stock data from the csv file
         Dim table As DataTable
         ' This local table is what the grid shows after Load; the searches still filter the field
         ' built at form load.
@@ -82,15 +82,15 @@ Public Class StockControl
 
             If Not Str Is Nothing Then
                 Dim row As DataRow
-                Dim CustomerData As String() = Str.Split(",")
+                Dim StockData As String() = Str.Split(",")
                 row = table.NewRow()
-                row.Item("ID") = CustomerData(0)
-                row.Item("name") = CustomerData(1)
-                row.Item("category") = CustomerData(2)
-                row.Item("quantity") = CustomerData(3)
-                row.Item("unit price") = CustomerData(4)
-                row.Item("Reorder Level") = CustomerData(5)
-                row.Item("Max Level") = CustomerData(6)
+                row.Item("ID") = StockData(0)
+                row.Item("name") = StockData(1)
+                row.Item("category") = StockData(2)
+                row.Item("quantity") = StockData(3)
+                row.Item("unit price") = StockData(4)
+                row.Item("Reorder Level") = StockData(5)
+                row.Item("Max Level") = StockData(6)
                 table.Rows.Add(row)
             End If
         Loop Until Str Is Nothing
