@@ -19,8 +19,7 @@ Public Class DeleteAccounts
                 If read Is Nothing Then
                     Exit Do
                 Else
-                    Dim splitter As String = read
-                    Dim bits As String() = splitter.Split(New Char() {","c})
+                    Dim bits As String() = read.Split(New Char() {","c})
                     Dim row As DataRow
                     row = NewDataTable.NewRow
 
@@ -56,7 +55,7 @@ Public Class DeleteAccounts
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
         Dim UserRead As String = "logindata.txt"
         Dim LoginRead As New System.IO.StreamReader(UserRead)
-        Dim splitter(8), WriteLine, read As String
+        Dim splitter(8), read As String
         Dim dataOut As String = "templogin.txt"
         Dim dataWriter As StreamWriter = New StreamWriter(dataOut)
 

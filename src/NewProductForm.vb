@@ -15,7 +15,6 @@ Public Class NewProductForm
         ' detect the encoding from a byte order mark.
         Dim inFile As New IO.StreamReader(filename, True)
         Dim outFile As IO.StreamWriter
-        Dim record(8) As String
         Dim line1, line2 As String
         'define files, strings and arrays
 
@@ -44,7 +43,6 @@ Public Class NewProductForm
 
         While inFile.Peek <> -1 'Do while there are more records
             line1 = inFile.ReadLine()
-            record = line1.Split(",")
             outFile.WriteLine(line1)
         End While
 

@@ -95,12 +95,8 @@ Public Class NewSale
 
         '''' Sales data file
         Dim sr2 As New StreamReader("sales.csv")
-        Dim item2(8) As String
         Dim line2 As String
-        Dim strfile3 As String
         Dim sale As String
-
-        strfile3 = "Temp.csv"
 
         Dim sw2 As New StreamWriter("salestemp.csv")
 
@@ -115,7 +111,6 @@ Public Class NewSale
                 Continue Do
             End If
 
-            item = line2.Split(",")
             sw2.WriteLine(line2)
         Loop
 

@@ -64,9 +64,6 @@ Public Class StockControl
         table = New DataTable("table")
 
         '   current numbers correspond to the orders in which the data is filed.
-        Dim File As String
-        File = "StockData.csv"
-        Dim objReader2 As StreamReader = New StreamReader(filename)
         table.Columns.Add("Id", Type.GetType("System.Int32"))
         table.Columns.Add("Name", Type.GetType("System.String"))
         table.Columns.Add("Category", Type.GetType("System.String"))
@@ -96,7 +93,6 @@ Public Class StockControl
         Loop Until Str Is Nothing
 
         objReader.Close()
-        objReader2.Close()
         DataGridView1.DataSource = table
     End Sub
 

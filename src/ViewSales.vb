@@ -4,7 +4,6 @@ Public Class ViewSales
         Dim file As String = "sales.csv"
         Dim reader As New System.IO.StreamReader(file)
         Dim dt As New DataTable("table")
-        file = ("StockData.csv")
         dt.Columns.Add("Id", Type.GetType("System.Int32"))
         dt.Columns.Add("Name", Type.GetType("System.String"))
         dt.Columns.Add("Quantity", Type.GetType("System.Int32"))
