@@ -61,15 +61,8 @@ Public Class PurchaseOrder2
                     Next
                     If k > 0 Then '//if equal make changes
 
-                        split(0) = split(0)
-                        split(1) = split(1)
-                        split(2) = split(2)
                         ' Field 3 of a stock record holds the quantity on hand.
                         split(3) = q
-                        split(4) = split(4)
-
-                        split(5) = split(5)
-                        split(6) = split(6)
 
                         result = Join(split, ",")
 
@@ -110,7 +103,6 @@ Public Class PurchaseOrder2
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
 
         Dim sr As New StreamReader("SupplierAddress.csv", True) '//supplier address file
-        Dim SupplierDetails(2) As String
 
         Dim thisline As String = Nothing
 
@@ -118,7 +110,6 @@ Public Class PurchaseOrder2
         ' Only the last line read is kept, and the list box shows that whole line.
         While sr.Peek <> -1
             thisline = sr.ReadLine()
-            SupplierDetails = thisline.Split(","c)
         End While
 
         sr.Close()
@@ -130,10 +121,6 @@ Public Class PurchaseOrder2
 
     Private Sub PurchaseOrder2_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Dim dt As New DataTable()
-        Dim namedTable As DataTable
-        namedTable = New DataTable("table")
-
-        Dim filepath0 As String = "StockData.csv"
         Dim reader As New StreamReader("PurchaseOrder.csv")
         'Create new Data Table
         dt.Columns.Add("ID", Type.GetType("System.String"))
