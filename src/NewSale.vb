@@ -7,7 +7,7 @@ Public Class NewSale
     Dim units As Integer
     Dim totalprice As Decimal = 0
     Dim unitPrice As Decimal
-    Dim unit2Price As Decimal
+    Dim linePrice As Decimal
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
 
         Dim strfile As String
@@ -39,7 +39,7 @@ Public Class NewSale
     Private Sub cmdAdd_Click(sender As Object, e As EventArgs) Handles cmdAdd.Click
         units = Val(txtUnits.Text)
         unitPrice = Val(txtUP.Text)
-        unit2Price = units * unitPrice
+        linePrice = units * unitPrice
         Dim refused As Boolean = True
 
         Dim strfile As String
@@ -77,7 +77,7 @@ Public Class NewSale
                     newline = Join(item, ",")
                     sw1.WriteLine(newline)
                     refused = False
-                    ListBox1.Items.Add(txtID2.Text & " " & txtName2.Text & " " & unit2Price)
+                    ListBox1.Items.Add(txtID2.Text & " " & txtName2.Text & " " & linePrice)
 
                 End If
 
@@ -87,7 +87,7 @@ Public Class NewSale
         sw1.Close()
         ' totalprice carries across every Add on this form; a sale that is refused or matches no
         ' stock row is neither added nor written to sales.csv.
-        If Not refused Then totalprice += unit2Price
+        If Not refused Then totalprice += linePrice
         txtTP.Text = totalprice
         ' sw1 must be closed first, or the copy would read an incomplete temp.csv.
         File.Delete("StockData.csv")
